@@ -20,8 +20,7 @@ Partial Public Class _Default
         Dim gridDataItem As Telerik.Web.UI.GridDataItem = TryCast(e.Item, Telerik.Web.UI.GridDataItem)
         ' Only data rows store an id; commands from other items keep the previous session value.
         If gridDataItem IsNot Nothing Then
-            Dim value As String = gridDataItem("Dictationid").Text
-            Session("Dictationid") = value
+            Session("Dictationid") = gridDataItem("Dictationid").Text
         End If
 
 
